@@ -70,13 +70,13 @@ Public Class Form2
     End Sub
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim path As String
-        Dim s1 As String = "\Documents\Tortavo BatterieBar\Back.jpg"
-        Dim s2 As String = "\Documents\Tortavo BatterieBar\Back1.jpg"
+        Dim s1 As String = "/Documents/Tortavo BatterieBar/Back.jpg"
+        Dim s2 As String = "/Documents/Tortavo BatterieBar/Back1.jpg"
         Dim pfadhome As String = Environment.GetEnvironmentVariable("USERPROFILE") & s1
         Dim pfad2home As String = Environment.GetEnvironmentVariable("USERPROFILE") & s2
         Dim pfad3home = Environment.GetEnvironmentVariable("USERPROFILE") & s1
         Dim pfad4home As String = Environment.GetEnvironmentVariable("USERPROFILE") & s2
-        path = Environment.GetEnvironmentVariable("USERPROFILE") & "\Documents\Tortavo BatterieBar\"
+        path = Environment.GetEnvironmentVariable("USERPROFILE") & "/Documents/Tortavo BatterieBar/"
 
         ' CheckBox7 is hidden and checked by default, so the preview is written whenever one was
         ' loaded. With no preview, no background file is touched.
@@ -94,7 +94,7 @@ Public Class Form2
                         If My.Settings.MainPath = "" Then
                             PafdWaehlen.Show()
                         Else
-                            PictureBox13.Image.Save(My.Settings.MainPath & "\Back.jpg")
+                            PictureBox13.Image.Save(My.Settings.MainPath & "/Back.jpg")
                         End If
                     End Try
                 End If
@@ -111,7 +111,7 @@ Public Class Form2
                         If My.Settings.MainPath = "" Then
                             PafdWaehlen.Show()
                         Else
-                            PictureBox13.Image.Save(My.Settings.MainPath & "\Back1.jpg")
+                            PictureBox13.Image.Save(My.Settings.MainPath & "/Back1.jpg")
                         End If
                     End Try
                 End If
