@@ -12,24 +12,29 @@ Public Class Form2
     ''' <summary>
     ''' Synchronous GET of an image. It throws on network errors or non-image content, so callers
     ''' wrap it in Try. DoEvents lets the form process pending messages once, after the response
-    ''' headers arrive.
+    ''' headers arrive. The picture is read into memory, as an image needs its stream for as long as
+    ''' it lives, and the response is closed on every path.
     ''' </summary>
     Public Function bildausinternet(ByVal sURL As String) As Image
 
         Dim inetRequest As Net.WebRequest
         Dim inetResponse As Net.WebResponse
         Dim isRead As IO.StreamReader
+        Dim inetBild As New IO.MemoryStream
 
         inetRequest = Net.WebRequest.Create(sURL)
         inetRequest.Method = "GET"
         inetResponse = inetRequest.GetResponse()
-        Application.DoEvents()
-        isRead = New IO.StreamReader(inetResponse.GetResponseStream)
+        Try
+            Application.DoEvents()
+            isRead = New IO.StreamReader(inetResponse.GetResponseStream)
+            isRead.BaseStream.CopyTo(inetBild)
+            isRead.Close()
+        Finally
+            inetResponse.Close()
+        End Try
 
-        bildausinternet = Drawing.Image.FromStream(isRead.BaseStream)
-
-        isRead.Close()
-        inetResponse.Close()
+        bildausinternet = Drawing.Image.FromStream(inetBild)
     End Function
     ''' <summary>
     ''' Copies "&lt;name&gt;.exe", resolved against the current directory, into the Startup folder.
