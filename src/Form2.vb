@@ -106,22 +106,26 @@ Public Class Form2
                 My.Settings.BildNR = "1"
                 My.Settings.Save()
             Catch
-                If (System.IO.Directory.Exists(path)) Then
-                    PictureBox13.Image.Save(pfad4home)
-                Else
-                    Try
-                        System.IO.Directory.CreateDirectory(path)
+                Try
+                    If (System.IO.Directory.Exists(path)) Then
                         PictureBox13.Image.Save(pfad4home)
-                    Catch ex As Exception
-                        If My.Settings.MainPath = "" Then
-                            PafdWaehlen.Show()
-                        Else
-                            PictureBox13.Image.Save(My.Settings.MainPath & "/Back1.jpg")
-                        End If
-                    End Try
-                End If
-                My.Settings.BildNR = "2"
-                My.Settings.Save()
+                    Else
+                        Try
+                            System.IO.Directory.CreateDirectory(path)
+                            PictureBox13.Image.Save(pfad4home)
+                        Catch ex As Exception
+                            If My.Settings.MainPath = "" Then
+                                PafdWaehlen.Show()
+                            Else
+                                PictureBox13.Image.Save(My.Settings.MainPath & "/Back1.jpg")
+                            End If
+                        End Try
+                    End If
+                    My.Settings.BildNR = "2"
+                    My.Settings.Save()
+                Catch ex As Exception
+                    MsgBox(ErrorToString)
+                End Try
             End Try
         End If
         If CheckBox10.Checked = True Then

@@ -170,6 +170,15 @@ Public Class Form2Tests
         Starten().Button1.PerformClick()
         Assert.True(File.Exists(Path.Combine(ordner, "Back1.jpg")))
         Assert.Equal("2", Settings.BildNR)
+
+        ' When Back1.jpg can't be written either, the error is shown and the rest is still saved.
+        File.Delete(Path.Combine(ordner, "Back1.jpg"))
+        Directory.CreateDirectory(Path.Combine(ordner, "Back1.jpg"))
+        Dim f As Form2 = Starten()
+        f.CheckBox10.Checked = True
+        Assert.Single(Beantworten(Sub() f.Button1.PerformClick()))
+        Assert.True(f.IsDisposed)
+        Assert.Equal("YES", Settings.Taskbar)
     End Sub
 
     <Fact>
