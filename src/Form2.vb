@@ -231,6 +231,7 @@ Public Class Form2
             .OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
             .SetValue(ApplicationName, ApplicationPath)
         End With
+        regKey.Close()
         regKey = Nothing
     End Sub
     ''' <summary>
@@ -244,6 +245,7 @@ Public Class Form2
             .OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
             .DeleteValue(ApplicationName, False)
         End With
+        regKey.Close()
         regKey = Nothing
     End Sub
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
