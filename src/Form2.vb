@@ -75,12 +75,8 @@ Public Class Form2
     End Sub
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim path As String
-        Dim s1 As String = "/Documents/Tortavo BatterieBar/Back.jpg"
-        Dim s2 As String = "/Documents/Tortavo BatterieBar/Back1.jpg"
-        Dim pfadhome As String = Environment.GetEnvironmentVariable("USERPROFILE") & s1
-        Dim pfad2home As String = Environment.GetEnvironmentVariable("USERPROFILE") & s2
-        Dim pfad3home = Environment.GetEnvironmentVariable("USERPROFILE") & s1
-        Dim pfad4home As String = Environment.GetEnvironmentVariable("USERPROFILE") & s2
+        Dim pfadhome As String = Environment.GetEnvironmentVariable("USERPROFILE") & "/Documents/Tortavo BatterieBar/Back.jpg"
+        Dim pfad2home As String = Environment.GetEnvironmentVariable("USERPROFILE") & "/Documents/Tortavo BatterieBar/Back1.jpg"
         path = Environment.GetEnvironmentVariable("USERPROFILE") & "/Documents/Tortavo BatterieBar/"
 
         ' CheckBox7 is hidden and checked by default, so the preview is written whenever one was
@@ -88,11 +84,11 @@ Public Class Form2
         If CheckBox7.Checked = True AndAlso PictureBox13.Image IsNot Nothing Then
             Try
                 If (System.IO.Directory.Exists(path)) Then
-                    PictureBox13.Image.Save(pfad3home)
+                    PictureBox13.Image.Save(pfadhome)
                 Else
                     Try
                         System.IO.Directory.CreateDirectory(path)
-                        PictureBox13.Image.Save(pfad3home)
+                        PictureBox13.Image.Save(pfadhome)
                     Catch ex As Exception
                         ' MainPath is used only when the Documents folder cannot be created or
                         ' written. When it is empty, PafdWaehlen is shown instead of saving.
@@ -108,11 +104,11 @@ Public Class Form2
             Catch
                 Try
                     If (System.IO.Directory.Exists(path)) Then
-                        PictureBox13.Image.Save(pfad4home)
+                        PictureBox13.Image.Save(pfad2home)
                     Else
                         Try
                             System.IO.Directory.CreateDirectory(path)
-                            PictureBox13.Image.Save(pfad4home)
+                            PictureBox13.Image.Save(pfad2home)
                         Catch ex As Exception
                             If My.Settings.MainPath = "" Then
                                 PafdWaehlen.Show()
